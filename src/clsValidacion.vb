@@ -8,7 +8,7 @@ Public Class clsValidacion
     ''' </summary>
     Public Shared Function ValidarVariable(ByVal Valor As Object, ByVal Modulo As String, ByVal Estilo As String) As clsResultado
         ' A new proxy is built per call, so each validation costs one round trip to the service.
-        Dim ws As New wsLanbeTo
+        Dim ws As New wsLanbeto.wsLanbeTo
 
         'Obtenemos los campos a validar
         Dim Campos As clsCampoReestriccion() = ws.ObtenerCamposReestricciones(Modulo)
