@@ -61,6 +61,7 @@ Public Class Servidor
                                   w.WriteStartElement("soap", "Fault", SoapNs)
                                   w.WriteElementString("faultcode", "soap:Server")
                                   w.WriteElementString("faultstring", ex.Message)
+                                  w.WriteElementString("detail", "")
                                   w.WriteEndElement()
                               End Sub)
         End Try
