@@ -52,7 +52,6 @@ Public Class Servidor
     Private Sub Responder(ByVal contexto As HttpListenerContext)
         Dim respuesta As Byte()
         Try
-            contexto.Response.StatusCode = 200
             respuesta = Sobre(Operar(contexto.Request.InputStream))
         Catch ex As Exception
             If TypeOf ex Is TargetInvocationException Then ex = ex.InnerException

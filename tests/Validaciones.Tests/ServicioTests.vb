@@ -2,8 +2,8 @@ Imports System.Threading
 Imports Validaciones.wsLanbeto
 Imports Xunit
 
-' Starts the wsLanbeTo stand-in at the address that App.config gives the library, with the sample
-' restriction files.
+' Starts the wsLanbeTo stand-in at the address the library resolves (App.config's, or the default
+' where Mono's settings provider can't read it), with the sample restriction files.
 Public Class StandIn
     Implements IDisposable
 
