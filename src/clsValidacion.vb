@@ -38,24 +38,22 @@ Public Class clsValidacion
         Select Case Campo.Tipo
             Case wsLanbeto.eTipoCampoReestriccion.Texto
                 Try
-                    ' A Nothing Valor gives a Nothing Vl. The Length check then throws, and the
-                    ' Catch returns ValorErrorTipo.
-                    Dim Vl As String = Valor
-                    ' The length limit is checked before the empty check, so an empty string
-                    ' always passes it and moves on to the null substitution.
-                    If Vl.Length > Campo.Length Then
-                        res.ConError = True
-                        res.MensajeError = "El campo sobrepasa el numero de caracteres"
-                        res.Valor = Vl
-                        Return res
-                    End If
+                    ' A Nothing or DBNull Valor gives a Nothing Vl. Unless ValidaNulo replaces it
+                    ' below, the Length check then throws, and the Catch returns ValorErrorTipo.
+                    Dim Vl As String = If(IsDBNull(Valor), Nothing, Valor)
                     ' An empty string is treated like a null. It is replaced by ValorSiNulo and
                     ' still reported with ConError True, so callers must read res.Valor rather
                     ' than discard it.
-                    If Campo.ValidaNulo AndAlso (IsDBNull(Vl) Or Vl = "") Then
+                    If Campo.ValidaNulo AndAlso (IsDBNull(Valor) Or Vl = "") Then
                         Vl = Campo.ValorSiNulo
                         res.ConError = True
                         res.MensajeError = "El campo es nulo y se sustituyo por " & Vl
+                        res.Valor = Vl
+                        Return res
+                    End If
+                    If Vl.Length > Campo.Length Then
+                        res.ConError = True
+                        res.MensajeError = "El campo sobrepasa el numero de caracteres"
                         res.Valor = Vl
                         Return res
                     End If
@@ -176,17 +174,19 @@ Public Class clsValidacion
                 End Try
             Case wsLanbeto.eTipoCampoReestriccion.Numerico
                 Try
-                    ' Implicit conversion to Integer. Nothing becomes 0. Numeric text is accepted,
+                    ' Implicit conversion to Integer after the null check. Nothing becomes 0
+                    ' unless ValidaNulo replaced it. Numeric text is accepted,
                     ' and fractions round half to even, so 2.5 becomes 2. Non-numeric text or
                     ' values outside the Integer range throw and reach the Catch.
-                    Dim Vl As Integer = Valor
-                    If Campo.ValidaNulo AndAlso IsDBNull(Vl) Then
+                    Dim Vl As Integer
+                    If Campo.ValidaNulo AndAlso (IsDBNull(Valor) Or Valor Is Nothing) Then
                         Vl = Campo.ValorSiNulo
                         res.ConError = True
                         res.MensajeError = "El campo es nulo y se sustituyo por " & Vl
                         res.Valor = Vl
                         Return res
                     End If
+                    Vl = Valor
                     For Each Validacion As clsValidacionesReestriccion In Campo.Validaciones
                         Select Case Validacion.TipoValidacion
                             Case eValidacionesReestriccion.Diferente
@@ -246,17 +246,19 @@ Public Class clsValidacion
                 End Try
             Case wsLanbeto.eTipoCampoReestriccion.Booleano
                 Try
-                    ' Implicit conversion to Boolean. Nothing becomes False, any non-zero number
+                    ' Implicit conversion to Boolean after the null check. Nothing becomes False
+                    ' unless ValidaNulo replaced it, any non-zero number
                     ' becomes True, and only "True" or "False" text is accepted. Other text throws
                     ' and reaches the Catch.
-                    Dim Vl As Boolean = Valor
-                    If Campo.ValidaNulo AndAlso IsDBNull(Vl) Then
+                    Dim Vl As Boolean
+                    If Campo.ValidaNulo AndAlso (IsDBNull(Valor) Or Valor Is Nothing) Then
                         Vl = Campo.ValorSiNulo
                         res.ConError = True
                         res.MensajeError = "El campo es nulo y se sustituyo por " & Vl
                         res.Valor = Vl
                         Return res
                     End If
+                    Vl = Valor
                     res.ConError = False
                     res.MensajeError = ""
                     res.Valor = Vl
@@ -270,17 +272,19 @@ Public Class clsValidacion
                 End Try
             Case wsLanbeto.eTipoCampoReestriccion.Fecha
                 Try
-                    ' Implicit conversion to Date. Nothing becomes Date.MinValue, and text is
+                    ' Implicit conversion to Date after the null check. Nothing becomes
+                    ' Date.MinValue unless ValidaNulo replaced it, and text is
                     ' parsed with the current culture. Unparsable text throws and reaches the
                     ' Catch.
-                    Dim Vl As Date = Valor
-                    If Campo.ValidaNulo AndAlso IsDBNull(Vl) Then
+                    Dim Vl As Date
+                    If Campo.ValidaNulo AndAlso (IsDBNull(Valor) Or Valor Is Nothing) Then
                         Vl = Campo.ValorSiNulo
                         res.ConError = True
                         res.MensajeError = "El campo es nulo y se sustituyo por " & Vl
                         res.Valor = Vl
                         Return res
                     End If
+                    Vl = Valor
                     For Each Validacion As clsValidacionesReestriccion In Campo.Validaciones
                         Select Case Validacion.TipoValidacion
                             Case eValidacionesReestriccion.Diferente
@@ -349,18 +353,17 @@ Public Class clsValidacion
             Case wsLanbeto.eTipoCampoReestriccion.FechaTexto
                 Try
                     Dim Vl As Date
-                    ' The TryParse result is ignored. Unparsable or Nothing input leaves Vl at
-                    ' Date.MinValue and goes on to the rules instead of reaching the Catch, so
-                    ' ValorErrorTipo is not used for bad text here.
-                    Date.TryParse(Valor, Vl)
-
-                    If Campo.ValidaNulo AndAlso IsDBNull(Vl) Then
+                    If Campo.ValidaNulo AndAlso (IsDBNull(Valor) Or Valor Is Nothing) Then
                         Vl = Campo.ValorSiNulo
                         res.ConError = True
                         res.MensajeError = "El campo es nulo y se sustituyo por " & Vl
                         res.Valor = Vl
                         Return res
                     End If
+                    ' Unparsable or Nothing input throws and reaches the Catch, which returns
+                    ' ValorErrorTipo.
+                    Vl = Date.Parse(Valor)
+
                     For Each Validacion As clsValidacionesReestriccion In Campo.Validaciones
                         Select Case Validacion.TipoValidacion
                             Case eValidacionesReestriccion.Diferente
@@ -424,9 +427,17 @@ Public Class clsValidacion
                 End Try
             Case wsLanbeto.eTipoCampoReestriccion.Decimal
                 Try
-                    ' Implicit conversion to Decimal. Text is parsed with the current culture, and
-                    ' Nothing becomes 0.
-                    Dim Vl As Decimal = Valor
+                    ' Implicit conversion to Decimal after the null check. Text is parsed with the
+                    ' current culture, and Nothing becomes 0 unless ValidaNulo replaced it.
+                    Dim Vl As Decimal
+                    If Campo.ValidaNulo AndAlso (IsDBNull(Valor) Or Valor Is Nothing) Then
+                        Vl = Campo.ValorSiNulo
+                        res.ConError = True
+                        res.MensajeError = "El campo es nulo y se sustituyo por " & Vl
+                        res.Valor = Vl
+                        Return res
+                    End If
+                    Vl = Valor
 
                     ' Truncation runs before rounding. When both flags are set the result already
                     ' has at most Decimals digits, so the rounding changes nothing: 2.349 becomes
@@ -440,14 +451,6 @@ Public Class clsValidacion
                         ' becomes 2.34 and 2.355 becomes 2.36. Decimals outside 0 to 28 throws,
                         ' and the Catch then returns ValorErrorTipo.
                         Vl = Math.Round(Vl, Campo.Decimals)
-                    End If
-
-                    If Campo.ValidaNulo AndAlso IsDBNull(Vl) Then
-                        Vl = Campo.ValorSiNulo
-                        res.ConError = True
-                        res.MensajeError = "El campo es nulo y se sustituyo por " & Vl
-                        res.Valor = Vl
-                        Return res
                     End If
                     For Each Validacion As clsValidacionesReestriccion In Campo.Validaciones
                         Select Case Validacion.TipoValidacion

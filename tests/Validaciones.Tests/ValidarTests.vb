@@ -31,6 +31,8 @@ Public Class ValidarTests
         c.ValidaNulo = True
         c.ValorSiNulo = "N/A"
         Esperar(clsValidacion.Validar("", c), True, "El campo es nulo y se sustituyo por N/A", "N/A")
+        Esperar(clsValidacion.Validar(Nothing, c), True, "El campo es nulo y se sustituyo por N/A", "N/A")
+        Esperar(clsValidacion.Validar(DBNull.Value, c), True, "El campo es nulo y se sustituyo por N/A", "N/A")
 
         c.ValidaCaracteres = True
         c.Caracteres = {New clsCaracteresReestriccion With {.CaracterInvalido = "/", .CaracterValido = "-", .ReemplazarCaracter = True},
@@ -52,6 +54,10 @@ Public Class ValidarTests
         Esperar(clsValidacion.Validar("150", c), True, "El campo es Mayor a 100", 150)
         Esperar(clsValidacion.Validar("99", c), False, "", 99)
         Esperar(clsValidacion.Validar("cien", c), True, NoCorresponde, "ERR")
+        c.ValidaNulo = True
+        c.ValorSiNulo = "7"
+        Esperar(clsValidacion.Validar(DBNull.Value, c), True, "El campo es nulo y se sustituyo por 7", 7)
+        Esperar(clsValidacion.Validar(Nothing, c), True, "El campo es nulo y se sustituyo por 7", 7)
     End Sub
 
     <Fact>
@@ -59,6 +65,9 @@ Public Class ValidarTests
         Dim c = Campo(eTipoCampoReestriccion.Booleano)
         Esperar(clsValidacion.Validar("True", c), False, "", True)
         Esperar(clsValidacion.Validar("quizas", c), True, NoCorresponde, "ERR")
+        c.ValidaNulo = True
+        c.ValorSiNulo = "True"
+        Esperar(clsValidacion.Validar(Nothing, c), True, "El campo es nulo y se sustituyo por True", True)
     End Sub
 
     <Fact>
@@ -68,14 +77,20 @@ Public Class ValidarTests
         Esperar(clsValidacion.Validar(New Date(2024, 3, 5), c), False, "", "2024/03/05")
         Assert.True(clsValidacion.Validar(New Date(1999, 12, 31), c).ConError)
         Esperar(clsValidacion.Validar("no es fecha", c), True, NoCorresponde, "ERR")
+        c.ValidaNulo = True
+        c.ValorSiNulo = "2010-05-06"
+        Esperar(clsValidacion.Validar(DBNull.Value, c), True, "El campo es nulo y se sustituyo por " & New Date(2010, 5, 6), New Date(2010, 5, 6))
     End Sub
 
     <Fact>
     Public Sub FechaTexto()
         Dim c = Campo(eTipoCampoReestriccion.FechaTexto, Regla(eValidacionesReestriccion.Menor, "2000-01-01"))
-        Esperar(clsValidacion.Validar("no es fecha", c), True, "El campo es Menor a 2000-01-01", Date.MinValue)
+        Esperar(clsValidacion.Validar("no es fecha", c), True, NoCorresponde, "ERR")
         c.FormatoFecha = "yyyy/MM/dd"
         Esperar(clsValidacion.Validar("2024-03-05", c), False, "", "2024/03/05")
+        c.ValidaNulo = True
+        c.ValorSiNulo = "2010-05-06"
+        Esperar(clsValidacion.Validar(Nothing, c), True, "El campo es nulo y se sustituyo por " & New Date(2010, 5, 6), New Date(2010, 5, 6))
     End Sub
 
     <Fact>
@@ -88,6 +103,9 @@ Public Class ValidarTests
         Esperar(clsValidacion.Validar(2.349D, c), False, "", 2.34D)
         Esperar(clsValidacion.Validar(-12.3456D, c), False, "", -12.34D)
         Esperar(clsValidacion.Validar(100D, c), True, "El campo es Mayor o Igual a 100", 100D)
+        c.ValidaNulo = True
+        c.ValorSiNulo = "2"
+        Esperar(clsValidacion.Validar(DBNull.Value, c), True, "El campo es nulo y se sustituyo por 2", 2D)
     End Sub
 
     <Fact>
