@@ -519,12 +519,11 @@ Public Class clsValidacion
     ''' <summary>
     ''' Truncates toward zero by cutting the string form of Valor at the first "." and keeping at
     ''' most Decimales digits. For example, 12.3456 with 2 gives "12" &amp; "." &amp; "34", which is
-    ''' 12.34, and -1.239 gives -1.23. This relies on the current culture writing "." as the decimal
-    ''' separator. Otherwise times has one element, the whole value comes back unchanged, and CDec
-    ''' parses it back with that same culture.
+    ''' 12.34, and -1.239 gives -1.23. Valor is written and read back in the invariant culture, so
+    ''' the separator is "." whatever the current culture.
     ''' </summary>
     Private Shared Function Truncar(Valor As Decimal, Decimales As Integer) As Decimal
-        Dim V As String = Valor
+        Dim V As String = Valor.ToString(Globalization.CultureInfo.InvariantCulture)
         Dim times() As String = V.Split(".")
         Dim V2 As String
         If times.Length > 1 Then
@@ -536,7 +535,7 @@ Public Class clsValidacion
         Else
             V2 = times(0)
         End If
-        Return CDec(V2)
+        Return Decimal.Parse(V2, Globalization.CultureInfo.InvariantCulture)
     End Function
 End Class
 ''' <summary>

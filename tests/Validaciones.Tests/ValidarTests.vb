@@ -103,6 +103,15 @@ Public Class ValidarTests
         Esperar(clsValidacion.Validar(2.349D, c), False, "", 2.34D)
         Esperar(clsValidacion.Validar(-12.3456D, c), False, "", -12.34D)
         Esperar(clsValidacion.Validar(100D, c), True, "El campo es Mayor o Igual a 100", 100D)
+        ' Truncation under a culture that writes "," as the decimal separator.
+        Dim cultura = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("es-ES")
+        Try
+            c.Redondear = False
+            Esperar(clsValidacion.Validar(2.349D, c), False, "", 2.34D)
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = cultura
+        End Try
         c.ValidaNulo = True
         c.ValorSiNulo = "2"
         Esperar(clsValidacion.Validar(DBNull.Value, c), True, "El campo es nulo y se sustituyo por 2", 2D)
