@@ -523,19 +523,18 @@ Public Class clsValidacion
     ''' the separator is "." whatever the current culture.
     ''' </summary>
     Private Shared Function Truncar(Valor As Decimal, Decimales As Integer) As Decimal
-        Dim V As String = Valor.ToString(Globalization.CultureInfo.InvariantCulture)
-        Dim times() As String = V.Split(".")
-        Dim V2 As String
-        If times.Length > 1 Then
-            If times(1).Length >= Decimales Then
-                V2 = times(0) & "." & times(1).Substring(0, Decimales)
+        Dim Partes() As String = Valor.ToString(Globalization.CultureInfo.InvariantCulture).Split(".")
+        Dim Truncado As String
+        If Partes.Length > 1 Then
+            If Partes(1).Length >= Decimales Then
+                Truncado = Partes(0) & "." & Partes(1).Substring(0, Decimales)
             Else
-                V2 = times(0) & "." & times(1)
+                Truncado = Partes(0) & "." & Partes(1)
             End If
         Else
-            V2 = times(0)
+            Truncado = Partes(0)
         End If
-        Return Decimal.Parse(V2, Globalization.CultureInfo.InvariantCulture)
+        Return Decimal.Parse(Truncado, Globalization.CultureInfo.InvariantCulture)
     End Function
 End Class
 ''' <summary>
